@@ -7,8 +7,8 @@ Public Class Form1
     'We read the number of months from TextBoxNumMonths when ButtonSimulate is clicked
     Dim numMonths As Integer
     'These are the starting paramters for the inflation
-    'We only perform inflation calculations for the first month and then assume the
-    'same amount for all the rest of the months
+    'Only the mean is for the first month: each later month's inflation is centred on the
+    'inflation of the month before, with the same standard deviation and minimum
     Dim inflationMeanFirstMonth As Double
     Dim inflationStdDev As Double
     Dim inflationMinimum As Double
@@ -31,6 +31,46 @@ Public Class Form1
         InitializeComponent()
 
         AddHandler ButtonSimulate.Click, AddressOf ButtonSimulate_Click
+    End Sub
+
+    'Reads the parameters, builds a new model from them, simulates it and shows the results
+    Private Sub ButtonSimulate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        myRDKApp = New RDKApplication
+        numMonths = TextBoxNumMonths.Text
+        inflationMeanFirstMonth = TextBoxNormalMean.Text
+        inflationStdDev = TextBoxNormalStdDev.Text
+        inflationMinimum = TextBoxNormalMin.Text
+
+        AddInputs()
+        AddOutputs()
+        myRDKApp.Simulate()
+
+        With myRDKApp.Outputs("Total")
+            TextBoxTotalMean.Text = Format(.Mean, "#,##0.00")
+            TextBoxTotalStdDev.Text = Format(.StdDev, "#,##0.00")
+            PictureBoxOutputHistogram.Image = .Histogram(PictureBoxOutputHistogram.Width * TWIPS_PER_PIXEL, _
+                PictureBoxOutputHistogram.Height * TWIPS_PER_PIXEL)
+        End With
+        PictureBoxSummaryGraph.Image = myRDKApp.Outputs.SummaryGraph("Monthly Totals", _
+            PictureBoxSummaryGraph.Width * TWIPS_PER_PIXEL, PictureBoxSummaryGraph.Height * TWIPS_PER_PIXEL)
+    End Sub
+
+    'The model, computed in each iteration from the inputs sampled for it
+    Private Sub myRDKApp_Iteration() Handles myRDKApp.Iteration
+        Dim inflation As Double = inflationMeanFirstMonth
+        Dim monthTotal As Double
+        Dim total As Double = 0
+
+        For i As Integer = 1 To numMonths
+            'This month's inflation is sampled around last month's (the first month's mean for month 1)
+            inflationInputs(i - 1).Distribution = RDKDistribution.Normal(inflation, inflationStdDev).Truncate(inflationMinimum)
+            inflation = inflationInputs(i - 1).Value
+
+            monthTotal = priceInputs(i - 1).Value * quantityInputs(i - 1).Value * (1 + inflation / 100)
+            myRDKApp.Outputs("Month" & i).Value = monthTotal
+            total = total + monthTotal
+        Next
+        myRDKApp.Outputs("Total").Value = total
     End Sub
 
     ''' <summary>
@@ -86,4 +126,12 @@ Public Class Form1
         myRDKApp.Outputs.Add("Total")
 
     End Sub
+
+    Private Function GetLognormalDistribution(ByVal mean As Double, ByVal stdDev As Double) As RDKDistribution
+        Return RDKDistribution.Lognormal(mean, stdDev)
+    End Function
+
+    Private Function GetTriangularDistribution(ByVal min As Double, ByVal mostLikely As Double, ByVal max As Double) As RDKDistribution
+        Return RDKDistribution.Triangular(min, mostLikely, max)
+    End Function
 End Class

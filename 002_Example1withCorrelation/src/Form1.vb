@@ -31,6 +31,46 @@ Public Class Form1
         AddHandler ButtonSimulate.Click, AddressOf ButtonSimulate_Click
     End Sub
 
+    Private Sub ButtonSimulate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        '   A new RDK application object for each simulation, so that no inputs are added twice
+        myRDKApp = New Palisade.RdkPia.RDKApplication
+
+        AddInputs()
+        AddOutputs()
+        AddCorrelation()
+
+        myRDKApp.Simulate()
+
+        '   Show the results for total profit
+        With myRDKApp.Outputs("Total Profit")
+            TextBoxTotalProfitMean.Text = Format(.Mean, "#,##0.00")
+            TextBoxTotalProfitStdDev.Text = Format(.StdDev, "#,##0.00")
+            PictureBoxGraph.Image = .Histogram(PictureBoxGraph.Width * TWIPS_PER_PIXEL, _
+                PictureBoxGraph.Height * TWIPS_PER_PIXEL)
+        End With
+
+    End Sub
+
+    ''' <summary>
+    ''' The model, computed in each iteration from the inputs sampled for it: each region's profit
+    ''' and their sum.
+    ''' </summary>
+    Private Sub myRDKApp_Iteration() Handles myRDKApp.Iteration
+
+        Dim totalProfit As Double = 0
+
+        Dim groupIndex As Long
+        For groupIndex = 1 To 3
+            regionProfits(groupIndex - 1).Value = _
+                (priceInputs(groupIndex - 1).Value - costInputs(groupIndex - 1).Value) * amtSoldInputs(groupIndex - 1).Value
+            totalProfit = totalProfit + regionProfits(groupIndex - 1).Value
+        Next groupIndex
+
+        myRDKApp.Outputs("Total Profit").Value = totalProfit
+
+    End Sub
+
     ''' <summary>
     ''' Field names are built as kind + region + column, e.g. "Price" + "2" + "3" = "Price23",
     ''' region 2's Min. Renaming a text box makes Controls.Item return Nothing, which fails on
@@ -199,5 +239,38 @@ Public Class Form1
         myCorrelation = Nothing
 
     End Sub
+
+    Private Function GetLognormalTruncatedDistribution(ByVal mean As Double, ByVal stdDev As Double, _
+        ByVal min As Double, ByVal max As Double) As Palisade.RdkPia.RDKDistribution
+
+        Return Palisade.RdkPia.RDKDistribution.Lognormal(mean, stdDev).Truncate(min, max)
+
+    End Function
+
+    Private Function GetNormalTruncatedDistribution(ByVal mean As Double, ByVal stdDev As Double, _
+        ByVal min As Double, ByVal max As Double) As Palisade.RdkPia.RDKDistribution
+
+        Return Palisade.RdkPia.RDKDistribution.Normal(mean, stdDev).Truncate(min, max)
+
+    End Function
+
+    Private Function GetTriangularDistribution(ByVal min As Double, ByVal mostLikely As Double, _
+        ByVal max As Double) As Palisade.RdkPia.RDKDistribution
+
+        Return Palisade.RdkPia.RDKDistribution.Triangular(min, mostLikely, max)
+
+    End Function
+
+    ''' <summary>
+    ''' The percentiles are in percent: the bottom value is at lowerPercentile and the top value at
+    ''' upperPercentile.
+    ''' </summary>
+    Private Function GetTrigenDistribution(ByVal bottomValue As Double, ByVal mostLikely As Double, _
+        ByVal topValue As Double, ByVal lowerPercentile As Double, ByVal upperPercentile As Double) _
+        As Palisade.RdkPia.RDKDistribution
+
+        Return Palisade.RdkPia.RDKDistribution.Trigen(bottomValue, mostLikely, topValue, lowerPercentile, upperPercentile)
+
+    End Function
 
 End Class
