@@ -19,6 +19,9 @@ Public Class RDKApplication
     Private ReadOnly random As New Random()
 
     Public Sub Simulate()
+        For Each correlation As RDKCorrelation In Correlations
+            correlation.Factorize()
+        Next
         For iterationIndex As Integer = 1 To ITERATIONS
             For Each input As RDKInput In Inputs
                 input.Percentile = Normal.CDF(0, 1, Normal.Sample(random, 0, 1))

@@ -12,6 +12,8 @@ Public Class RDKCorrelation
     Private ReadOnly firstIndex As Integer
     Private ReadOnly correlatedInputs() As RDKInput
     Private ReadOnly coefficients(,) As Double
+    ' The Cholesky factor of the matrix, taken once a run by Factorize.
+    Private factor As MathNet.Numerics.LinearAlgebra.Matrix(Of Double)
 
     Friend Sub New(ByVal size As Integer, ByVal firstIndex As Integer)
         Me.firstIndex = firstIndex
@@ -41,10 +43,14 @@ Public Class RDKCorrelation
         End Set
     End Property
 
+    Friend Sub Factorize()
+        factor = DenseMatrix.OfArray(coefficients).Cholesky().Factor
+    End Sub
+
     ''' <summary>Gives each of its inputs this iteration's percentile, correlated with the others'.</summary>
     Friend Sub Sample(ByVal random As Random)
         Dim normals = DenseVector.OfArray(Normal.Samples(random, 0, 1).Take(correlatedInputs.Length).ToArray())
-        Dim correlated = DenseMatrix.OfArray(coefficients).Cholesky().Factor * normals
+        Dim correlated = factor * normals
         For i As Integer = 0 To correlatedInputs.Length - 1
             correlatedInputs(i).Percentile = Normal.CDF(0, 1, correlated(i))
         Next

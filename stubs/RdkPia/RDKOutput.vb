@@ -41,8 +41,9 @@ Public Class RDKOutput
         Dim graph = NewGraph(widthTwips, heightTwips)
         Using g = Graphics.FromImage(graph)
             Dim barWidth = graph.Width / BINS
+            Dim tallest = counts.Max()
             For i As Integer = 0 To BINS - 1
-                Dim barHeight = graph.Height * counts(i) / counts.Max()
+                Dim barHeight = graph.Height * counts(i) / tallest
                 g.FillRectangle(Brushes.SteelBlue, CSng(i * barWidth), CSng(graph.Height - barHeight), CSng(barWidth - 1), CSng(barHeight))
             Next
         End Using
@@ -87,17 +88,20 @@ Public Class RDKOutputs
         Dim outputs = ranges(rangeName)
         Dim graph = RDKOutput.NewGraph(widthTwips, heightTwips)
         If outputs.Length = 0 Then Return graph
-        Dim low = outputs.Min(Function(output) output.Values.Percentile(5))
-        Dim high = outputs.Max(Function(output) output.Values.Percentile(95))
+        Dim bottoms = outputs.Select(Function(output) output.Values.Percentile(5)).ToArray()
+        Dim tops = outputs.Select(Function(output) output.Values.Percentile(95)).ToArray()
+        Dim low = bottoms.Min()
+        Dim high = tops.Max()
         Dim y As Func(Of Double, Single) =
             Function(v) CSng(If(high > low, graph.Height * (high - v) / (high - low), graph.Height / 2))
         Dim barWidth = graph.Width / outputs.Length
         Using g = Graphics.FromImage(graph)
             For i As Integer = 0 To outputs.Length - 1
                 Dim x = CSng(i * barWidth)
-                Dim top = y(outputs(i).Values.Percentile(95))
-                g.FillRectangle(Brushes.LightSteelBlue, x, top, CSng(barWidth - 1), y(outputs(i).Values.Percentile(5)) - top)
-                g.DrawLine(Pens.DarkBlue, x, y(outputs(i).Mean), CSng(x + barWidth - 1), y(outputs(i).Mean))
+                Dim top = y(tops(i))
+                Dim mean = y(outputs(i).Mean)
+                g.FillRectangle(Brushes.LightSteelBlue, x, top, CSng(barWidth - 1), y(bottoms(i)) - top)
+                g.DrawLine(Pens.DarkBlue, x, mean, CSng(x + barWidth - 1), mean)
             Next
         End Using
         Return graph
